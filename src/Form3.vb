@@ -22,7 +22,8 @@ Public Class Form3
         DataGridView1.SelectAll()
         Dim dataObj As DataObject = _
             DataGridView1.GetClipboardContent()
-        Clipboard.SetDataObject(dataObj)
+        ' A grid with no cells gives no content; the clipboard then stays cleared.
+        If dataObj IsNot Nothing Then Clipboard.SetDataObject(dataObj)
         ' The data object already holds the copied text, so clearing the selection leaves the
         ' clipboard intact.
         DataGridView1.ClearSelection()

@@ -37,6 +37,12 @@ Public Class FormsTests
             Assert.Contains(String.Join(vbTab, row), text)
         Next
         Assert.Equal(0, grid.SelectedCells.Count)
+        'a file with only the header gives no cells to copy: the clipboard is left empty
+        Dim path As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(path, "Name,Note" & vbLf)
+        Forms.Form1.readfile(path)
+        Forms.Form3.CopyToClipboardToolStripMenuItem.PerformClick()
+        Assert.Equal("", Clipboard.GetText())
     End Sub
 
     <Fact>
